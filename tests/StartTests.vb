@@ -1,4 +1,3 @@
-Imports System.Diagnostics
 Imports Xunit
 
 Public Class StartTests
