@@ -63,7 +63,7 @@ Public Class frmMain
             lblSample.Font = New Font("Comic Sans MS", lblSample.Font.Size, lblSample.Font.Style)
         Else
             ' Toggle the font of the label.
-            lblSample.Font = New Font("Ariel", lblSample.Font.Size, lblSample.Font.Style)
+            lblSample.Font = New Font("Arial", lblSample.Font.Size, lblSample.Font.Style)
         End If
     End Sub
 End Class

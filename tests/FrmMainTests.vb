@@ -38,7 +38,7 @@ Public Class FrmMainTests
 
     <Fact>
     Public Sub ComicSansBoxChangesTheFamilyAndKeepsSizeAndStyle()
-        Using form As New frmMain(), comic As New Font("Comic Sans MS", 8)
+        Using form As New frmMain(), comic As New Font("Comic Sans MS", 8), arial As New Font("Arial", 8)
             Dim label As Label = form.Controls("lblSample")
             Dim before As String = label.Font.FontFamily.Name
             Assert.NotEqual(comic.FontFamily.Name, before)
@@ -50,7 +50,7 @@ Public Class FrmMainTests
             Assert.Equal(size, label.Font.Size)
             Assert.Equal(FontStyle.Bold Or FontStyle.Underline, label.Font.Style)
             Box(form, "chkComicSans").Checked = False
-            Assert.NotEqual(comic.FontFamily.Name, label.Font.FontFamily.Name)
+            Assert.Equal(arial.FontFamily.Name, label.Font.FontFamily.Name)
             Assert.Equal(size, label.Font.Size)
             Assert.Equal(FontStyle.Bold Or FontStyle.Underline, label.Font.Style)
         End Using
